@@ -16,4 +16,4 @@ for i in $(seq 30); do runuser -u postgres -- pg_isready -q && break; sleep 1; d
 psql_admin() { runuser -u postgres -- psql -q -v ON_ERROR_STOP=1 "$@"; }
 psql_admin -tc "SELECT 1 FROM pg_roles WHERE rolname = 'crm'" | grep -q 1 || psql_admin -c "CREATE ROLE crm LOGIN PASSWORD 'crm'"
 psql_admin -tc "SELECT 1 FROM pg_database WHERE datname = 'crm'" | grep -q 1 || psql_admin -c "CREATE DATABASE crm OWNER crm"
-PGPASSWORD=crm psql -q -v ON_ERROR_STOP=1 -h 127.0.0.1 -U crm -d crm -f db/schema.sql -f db/sample.sql
+PGOPTIONS="-c client_min_messages=warning" PGPASSWORD=crm psql -q -v ON_ERROR_STOP=1 -h 127.0.0.1 -U crm -d crm -f db/schema.sql -f db/sample.sql

@@ -49,7 +49,7 @@ Partial Class CRM_RadiologyLabResults
         reptype = hdnRepType.Value.ToString().Trim()
         ptNo = Convert.ToString(Session("CRMPtno"))
         dtReg = _bll.GetBillDetails(ptNo, reptype)
-        If Not IsNothing(dtReg) AndAlso dtReg.Rows.Count > 0 Then
+        If Not IsNothing(dtReg) Then
             rptList.DataSource = dtReg
             rptList.DataBind()
         End If
@@ -74,6 +74,7 @@ Partial Class CRM_RadiologyLabResults
                 End If
             End If
             btnview.Style.Remove("display")
+            btnview.Attributes("style") = btnview.Style.Value ' Mono's Style.Remove leaves the style attribute as it was
         End If
         _GenFun.RunScript(Me, " SetBackGround('" & System.Web.HttpUtility.JavaScriptStringEncode(Convert.ToString(BillNo)) & "');LoadTest();", False)
     End Sub
