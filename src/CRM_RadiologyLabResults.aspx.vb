@@ -59,9 +59,9 @@ Partial Class CRM_RadiologyLabResults
         If BillNo.ToString().Trim().Length > 0 Then
             Dim dtTest As DataTable
             If hdnRepType.Value.ToString() = "R" Then
-                dtTest = _bll.FillRadiologyDetails(BillNo)
+                dtTest = _bll.FillRadiologyDetails(BillNo, Convert.ToString(Session("CRMPtno")))
             Else
-                dtTest = _bll.FillTestDetails(BillNo)
+                dtTest = _bll.FillTestDetails(BillNo, Convert.ToString(Session("CRMPtno")))
             End If
             If Not IsNothing(dtTest) Then
                 If dtTest.Rows.Count > 0 Then

@@ -48,8 +48,8 @@ Public Class CrmDataTests
         TestDb.AddBill(ptNo & "-1", ptNo, #3/1/2024#, {"DIL", "Y", "Y"}, {"DIR", "Y", "N"})
         TestDb.Run("INSERT INTO bill_child VALUES (@p0, 3, 2, 'DIL')", ptNo & "-1")
 
-        Dim lab As DataTable = New CrmBLL().FillTestDetails(ptNo & "-1")
-        Dim radiology As DataTable = New CrmBLL().FillRadiologyDetails(ptNo & "-1")
+        Dim lab As DataTable = New CrmBLL().FillTestDetails(ptNo & "-1", ptNo)
+        Dim radiology As DataTable = New CrmBLL().FillRadiologyDetails(ptNo & "-1", ptNo)
 
         Assert.Equal({1, 3}, lab.Rows.Cast(Of DataRow).Select(Function(r) CInt(r("BMC_SLNO"))))
         Assert.Equal({"Y", "N"}, lab.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("TSC_CHECKED"))))

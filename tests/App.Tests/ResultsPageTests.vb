@@ -77,6 +77,10 @@ Public Class ResultsPageTests
         Assert.DoesNotContain("type=""checkbox""", items(2)(3))
         Assert.Contains("SetBackGround('" & ptNo & "-L');LoadTest();", page.Html)
         Assert.Matches("<div id=""btnview"" class=""option_box"" style=""(?![^""]*display)", page.Html)
+
+        page.PostBack("btnbind", New Dictionary(Of String, String) From {{"hdnBillNo", AddPatientWithBills("HO") & "-L"}, {"hdnSelectId", "btnLab"}})
+
+        Assert.Empty(page.Rows("tblTestList"))
     End Sub
 
 End Class
