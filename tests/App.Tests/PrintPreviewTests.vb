@@ -1,4 +1,4 @@
-''' <summary>Job 5 over HTTP: the ticked results go to the lab or radiology print preview.</summary>
+''' <summary>Over HTTP: the ticked results go to the lab or radiology print preview.</summary>
 Public Class PrintPreviewTests
 
     ''' <summary>Signs in a new patient whose bill holds three checked items of the report type, and picks that bill.</summary>

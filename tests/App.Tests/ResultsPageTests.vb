@@ -1,4 +1,5 @@
-''' <summary>Jobs 1 to 4 over HTTP, against the program as scripts/start.sh serves it, signed in through the stand-in.</summary>
+''' <summary>The results page over HTTP: the patient's details, the bill lists and a bill's items, against the program
+''' as scripts/start.sh serves it, signed in through the stand-in.</summary>
 Public Class ResultsPageTests
 
     Private Shared ReadOnly Types As New Dictionary(Of String, String) From {{"hdnRepType", "R"}, {"hdnSelectId", "btnRadiology"}}
