@@ -46,7 +46,7 @@ Partial Class CRM_RadiologyLabResults
         Dim _bll As New CrmBLL
         Dim reptype As String = ""
         Dim ptNo As String = ""
-        reptype = hdnRepType.Value.ToString().Trim()
+        reptype = hdnRepType.Value.Trim()
         ptNo = Convert.ToString(Session("CRMPtno"))
         dtReg = _bll.GetBillDetails(ptNo, reptype)
         If Not IsNothing(dtReg) Then
@@ -58,7 +58,7 @@ Partial Class CRM_RadiologyLabResults
         Dim _bll As New CrmBLL
         If BillNo.ToString().Trim().Length > 0 Then
             Dim dtTest As DataTable
-            If hdnRepType.Value.ToString() = "R" Then
+            If hdnRepType.Value = "R" Then
                 dtTest = _bll.FillRadiologyDetails(BillNo, Convert.ToString(Session("CRMPtno")))
             Else
                 dtTest = _bll.FillTestDetails(BillNo, Convert.ToString(Session("CRMPtno")))
@@ -80,9 +80,9 @@ Partial Class CRM_RadiologyLabResults
     End Sub
     Protected Sub btnbind_Click(sender As Object, e As System.EventArgs) Handles btnbind.ServerClick
         Dim BillNo As String = ""
-        BillNo = hdnBillNo.Value.ToString()
+        BillNo = hdnBillNo.Value
         FillTestDetails(BillNo)
-        Dim id As String = hdnSelectId.Value.ToString()
+        Dim id As String = hdnSelectId.Value
         _GenFun.RunScript(Me, "setselect('" & System.Web.HttpUtility.JavaScriptStringEncode(id) & "')", True)
     End Sub
 
@@ -114,14 +114,14 @@ Partial Class CRM_RadiologyLabResults
         Next
 
         Dim urlPPTQA As String = ""
-        If hdnRepType.Value.ToString() = "R" Then
+        If hdnRepType.Value = "R" Then
             urlPPTQA = "../Radiology/RadiologyResultPrintPreview.aspx?Page=ResultPreview&PrintStat=N"
         Else
             urlPPTQA = "../LabResult/ResultPrintPreview.aspx?Page=ResultPreview&PrintStat=N"
         End If
         Session("PrintData") = dtReturn
         If dtReturn.Rows.Count > 0 Then
-            Dim id As String = hdnSelectId.Value.ToString()
+            Dim id As String = hdnSelectId.Value
             _GenFun.RunScript(Me, "PrintPreview('" & urlPPTQA & "'); setselect('" & System.Web.HttpUtility.JavaScriptStringEncode(id) & "'); LoadTest();", True)
         End If
 
@@ -129,7 +129,7 @@ Partial Class CRM_RadiologyLabResults
 
     Protected Sub btnReportType_Click(sender As Object, e As System.EventArgs) Handles btnReportType.ServerClick
         FillBillDetails()
-        Dim id As String = hdnSelectId.Value.ToString()
+        Dim id As String = hdnSelectId.Value
         _GenFun.RunScript(Me, "setselect('" & System.Web.HttpUtility.JavaScriptStringEncode(id) & "')", True)
     End Sub
 End Class
