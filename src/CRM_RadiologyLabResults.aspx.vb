@@ -113,16 +113,16 @@ Partial Class CRM_RadiologyLabResults
             End If
         Next
 
-        Dim urlPPTQA As String = ""
+        Dim urlPreview As String = ""
         If hdnRepType.Value = "R" Then
-            urlPPTQA = "../Radiology/RadiologyResultPrintPreview.aspx?Page=ResultPreview&PrintStat=N"
+            urlPreview = "../Radiology/RadiologyResultPrintPreview.aspx?Page=ResultPreview&PrintStat=N"
         Else
-            urlPPTQA = "../LabResult/ResultPrintPreview.aspx?Page=ResultPreview&PrintStat=N"
+            urlPreview = "../LabResult/ResultPrintPreview.aspx?Page=ResultPreview&PrintStat=N"
         End If
         Session("PrintData") = dtReturn
         If dtReturn.Rows.Count > 0 Then
             Dim id As String = hdnSelectId.Value
-            _GenFun.RunScript(Me, "PrintPreview('" & urlPPTQA & "'); setselect('" & System.Web.HttpUtility.JavaScriptStringEncode(id) & "'); LoadTest();", True)
+            _GenFun.RunScript(Me, "PrintPreview('" & urlPreview & "'); setselect('" & System.Web.HttpUtility.JavaScriptStringEncode(id) & "'); LoadTest();", True)
         End If
 
     End Sub
